@@ -159,9 +159,9 @@ Public Class frmMain
         ' blank, then the balance in the acoount will be incremented with the amount the user has inputed
         If rdoDeposit.Checked Then
             txtDeposit.Visible = True
-            ' A blank or non-numeric deposit is skipped with no message.
-            If IsNumeric(txtDeposit.Text) And txtDeposit.Text.Trim.Length > 0 Then
-                accountBalance += Convert.ToDecimal(txtDeposit.Text)
+            ' A blank, non-numeric or negative deposit is skipped with no message.
+            If IsNumeric(txtDeposit.Text) And txtDeposit.Text.Trim.Length > 0 AndAlso CDec(txtDeposit.Text) >= 0 Then
+                accountBalance += CDec(txtDeposit.Text)
                 lblBalance.Text = accountBalance.ToString
                 Call MessageBox.Show("Your deposit of " & txtDeposit.Text & " has been added to you account.", msgTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -173,8 +173,7 @@ Public Class frmMain
         ' once the radio button is selected that amount will be assigned to the amount variable
         If rdoWithdraw.Checked Then
             txtDeposit.Enabled = False
-            ' If no preset is checked, amount stays 0, so the check passes and the balance does
-            ' not change.
+            ' If no preset is checked, amount stays 0 and nothing is withdrawn or shown.
             amount = 0
             If rdo20.Checked Then
                 amount = 20
@@ -192,7 +191,7 @@ Public Class frmMain
             ' else the user won't be able to do the transaction
             If accountBalance - amount < 0 Then
                 Call MessageBox.Show("You don't have enough money in the account you creep!", msgTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Else
+            ElseIf amount > 0 Then
                 accountBalance = accountBalance - amount
                 lblBalance.Text = accountBalance.ToString
                 Call MessageBox.Show("Your withdrawal of " & amount & " has been deducted from your account.", msgTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)

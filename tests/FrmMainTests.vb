@@ -128,6 +128,9 @@ Public Class FrmMainTests
             Find(form, "txtDeposit").Text = "25"
             Transact(form)
             Assert.Equal(before + 25, Balance(form))
+            Find(form, "txtDeposit").Text = "2.5e1"
+            Transact(form)
+            Assert.Equal(before + 50, Balance(form))
         End Using
     End Sub
 
@@ -174,11 +177,11 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub BlankOrNonNumericDepositChangesNothing()
+    Public Sub BlankNonNumericOrNegativeDepositChangesNothing()
         Using form = Open()
             LogIn(form)
             Dim before = Balance(form)
-            For Each amount In {"", "ten"}
+            For Each amount In {"", "ten", "-25"}
                 Find(form, "txtDeposit").Text = amount
                 Assert.Equal(0, Transact(form, "rdoDeposit"))
                 Assert.Equal(before, Balance(form))
